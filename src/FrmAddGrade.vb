@@ -40,9 +40,9 @@ Public Class FrmAddGrade
     End Sub
 
     Private Sub resetall()
-        TxtIncrementL.Text = CStr(1) ' \ The Increments \
-        TxtIncrementM.Text = CStr(1)
-        TxtIncrementS.Text = CStr(1)
+        TxtIncrementL.Text = CStr(0) ' \ The Increments \
+        TxtIncrementM.Text = CStr(0)
+        TxtIncrementS.Text = CStr(0)
 
         ListGradesL.Items.Clear()
         ListGradesM.Items.Clear()
@@ -166,18 +166,17 @@ Public Class FrmAddGrade
     End Sub
 
     Private Sub FindSelectedGrade()
-        ' The three panels are checked together with Or, so a grade checked on a hidden panel
-        ' counts too. C is tested last, so the default C only wins when no other grade is checked
-        ' on any panel.
-        If RdbLA.Checked Or RdbMA.Checked Or RdbSA.Checked Then
+        ' Only the panel that formsize shows is read, since a mouse click checks a grade on that
+        ' panel alone and a hidden panel can still hold an earlier grade.
+        If formsize = 3 And RdbLA.Checked Or formsize = 2 And RdbMA.Checked Or formsize = 1 And RdbSA.Checked Then
             selectedgrade = "A"
-        ElseIf RdbLB.Checked Or RdbMB.Checked Or RdbSB.Checked Then
+        ElseIf formsize = 3 And RdbLB.Checked Or formsize = 2 And RdbMB.Checked Or formsize = 1 And RdbSB.Checked Then
             selectedgrade = "B"
-        ElseIf RdbLD.Checked Or RdbMD.Checked Or RdbSD.Checked Then
+        ElseIf formsize = 3 And RdbLD.Checked Or formsize = 2 And RdbMD.Checked Or formsize = 1 And RdbSD.Checked Then
             selectedgrade = "D"
-        ElseIf RdbLE.Checked Or RdbME.Checked Or RdbSE.Checked Then
+        ElseIf formsize = 3 And RdbLE.Checked Or formsize = 2 And RdbME.Checked Or formsize = 1 And RdbSE.Checked Then
             selectedgrade = "E"
-        ElseIf RdbLC.Checked Or RdbMC.Checked Or RdbSC.Checked Then
+        ElseIf formsize = 3 And RdbLC.Checked Or formsize = 2 And RdbMC.Checked Or formsize = 1 And RdbSC.Checked Then
             selectedgrade = "C"
         End If
     End Sub

@@ -34,6 +34,8 @@ Public Class FrmAddGradeTests
     <Fact>
     Public Sub AddGradeListsEveryGradeCountsThemAndMovesTheMarkers()
         Using form = Opened()
+            ' The shortcut checks A on every panel; a click then checks a grade on the shown one.
+            form.Press(Keys.A)
             For Each grade In {form.RdbLA, form.RdbLB, form.RdbLB}
                 grade.Checked = True
                 form.BtnAddGradeL.PerformClick()
@@ -95,7 +97,7 @@ Public Class FrmAddGradeTests
                 Assert.Empty(list.Items)
             Next
             For Each counter In {form.TxtIncrementL, form.TxtIncrementM, form.TxtIncrementS}
-                Assert.Equal("1", counter.Text)
+                Assert.Equal("0", counter.Text)
             Next
             Assert.True(form.RdbLC.Checked And form.RdbMC.Checked And form.RdbSC.Checked)
             AssertMarker(form.PnlAvgM, form.LinAvgM, 2)
