@@ -40,9 +40,9 @@ Public Class FrmAddGrade
     End Sub
 
     Private Sub resetall()
-        TxtIncrementL.Text = CStr(0) ' \ The Increments \
-        TxtIncrementM.Text = CStr(0)
-        TxtIncrementS.Text = CStr(0)
+        TxtIncrementL.Text = "0" ' \ The Increments \
+        TxtIncrementM.Text = "0"
+        TxtIncrementS.Text = "0"
 
         ListGradesL.Items.Clear()
         ListGradesM.Items.Clear()
@@ -51,7 +51,7 @@ Public Class FrmAddGrade
         TxtTitleM.Clear()
         TxtTitleS.Clear()
 
-        lineY = CDec(0)
+        lineY = 0
         ' Centring the markers puts them on C: 500 on large, 350 on medium and 200 on small.
         lineXL = PnlAvgL.Width / 2
         LinAvgL.Location = New Drawing.Point(CInt(lineXL), CInt(lineY))
@@ -62,16 +62,16 @@ Public Class FrmAddGrade
 
 
         AlptoNum = 0
-        GradeAvgNum = CDec(0)
+        GradeAvgNum = 0
         selectedgrade = ""
         incrementer = 0
         sum = 0
         amt = 0
         highGrade = ""
         lowGrade = ""
-        percentage = CDec(0)
+        percentage = 0
         roundedDown = 0
-        remainder = CDec(0)
+        remainder = 0
 
         RdbSC.Checked = True
         RdbMC.Checked = True
@@ -144,7 +144,7 @@ Public Class FrmAddGrade
 
         FindSelectedGrade()
 
-        AryGradeAlp.Add(selectedgrade.ToString) 'Add string to the array
+        AryGradeAlp.Add(selectedgrade) 'Add string to the array
 
         Dim grade
         For Each grade In AryGradeAlp
@@ -258,7 +258,7 @@ Public Class FrmAddGrade
 
     Private Sub FindPercentage()
         roundedDown = CInt(Math.Floor(GradeAvgNum))
-        remainder = GradeAvgNum - CDec(roundedDown)
+        remainder = GradeAvgNum - roundedDown
     End Sub
 
     Private Sub FindLineLocation()
@@ -267,11 +267,11 @@ Public Class FrmAddGrade
             ' 0. Then percentage is 0 and x would equal the panel width, so 5 is taken off to keep
             ' the 10-wide marker partly inside. For example, on the large panel 1000 - 0 - 5 =
             ' 995.
-            lineXL = PnlAvgL.Width - (PnlAvgL.Width * percentage) - CDec(5)
+            lineXL = PnlAvgL.Width - (PnlAvgL.Width * percentage) - 5
             LinAvgL.Location = New Drawing.Point(CInt(lineXL), CInt(lineY))
-            lineXM = PnlAvgM.Width - (PnlAvgM.Width * percentage) - CDec(5)
+            lineXM = PnlAvgM.Width - (PnlAvgM.Width * percentage) - 5
             LinAvgM.Location = New Drawing.Point(CInt(lineXM), CInt(lineY))
-            lineXS = PnlAvgS.Width - (PnlAvgS.Width * percentage) - CDec(5)
+            lineXS = PnlAvgS.Width - (PnlAvgS.Width * percentage) - 5
             LinAvgS.Location = New Drawing.Point(CInt(lineXS), CInt(lineY))
         Else
             ' A sits on the left and E on the right, so a higher average moves the marker left.
