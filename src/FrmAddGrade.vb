@@ -155,7 +155,7 @@ Public Class FrmAddGrade
 
         FindAverage()
         convertBack()
-        FindPercentage()
+        FindRemainder()
         FindLineLocation() 'Calculate where to put the line
 
 
@@ -256,7 +256,7 @@ Public Class FrmAddGrade
         End If
     End Sub
 
-    Private Sub FindPercentage()
+    Private Sub FindRemainder()
         roundedDown = CInt(Math.Floor(GradeAvgNum))
         remainder = GradeAvgNum - roundedDown
     End Sub
