@@ -2,7 +2,7 @@ Public Class FrmAddGrade
     Dim AryGradeAlp As New ArrayList() 'Here for the whole form not just inside one object
     Dim AlptoNum As Integer 'Convert letter grades to numbers
     Dim GradeAvgNum As Decimal
-    Dim selectedgrade As String 'The grade that the userer has selected currently
+    Dim selectedgrade As String 'The grade that the user has selected currently
     Dim incrementer As Integer = 0 'How many grades have been added
     Dim sum As Integer 'The sum
     Dim amt As Integer ' The amount of grades
